@@ -153,7 +153,7 @@ Partial Class Form1
         '
         'Respuesta_EscogidaTextBox
         '
-        Me.Respuesta_EscogidaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RomanosBindingSource, "Respuesta Escogida", True))
+        Me.Respuesta_EscogidaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RomanosBindingSource, "Respuesta Escogida", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Respuesta_EscogidaTextBox.Location = New System.Drawing.Point(138, 660)
         Me.Respuesta_EscogidaTextBox.Name = "Respuesta_EscogidaTextBox"
         Me.Respuesta_EscogidaTextBox.Size = New System.Drawing.Size(100, 20)

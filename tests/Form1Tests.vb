@@ -92,6 +92,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Review_ShowsEachQuestionsCorrectAnswerBesideTheOneGiven()
+        Dim dadas As New System.Collections.Generic.List(Of Integer)
+        While form.Button1.Visible
+            dadas.Add(If(dadas.Count Mod 2 = 0, Correcta(), Incorrecta()))
+            Contestar(dadas(dadas.Count - 1))
+            form.Button1.PerformClick()
+        End While
+        form.Button2.PerformClick()
+        form.Button3.PerformClick()
+
+        For pregunta As Integer = dadas.Count - 1 To dadas.Count - 2 Step -1
+            form.Button4.PerformClick()
+            Assert.Equal(Preguntas().Rows(pregunta)("Respuesta Correcta"), form.Label10.Text)
+            Assert.Equal(dadas(pregunta).ToString(), form.Label11.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ReadingGuide_LeemeShowsItAndContinuarHidesIt()
         form.Button8.PerformClick()
         Assert.True(form.RichTextBox1.Visible)
