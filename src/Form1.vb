@@ -79,7 +79,10 @@ Public Class Form1
         Label14.Visible = True
 
         Label7.Text = Label2.Text
+        ' The row keeps the last answer for the review; only the text box is cleared.
+        Respuesta_EscogidaTextBox.DataBindings("Text").DataSourceUpdateMode = System.Windows.Forms.DataSourceUpdateMode.Never
         Respuesta_EscogidaTextBox.Clear()
+        Button2.Visible = False
         Button3.Visible = True
         Button4.Visible = False
         Button5.Visible = False

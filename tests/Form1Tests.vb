@@ -87,6 +87,8 @@ Public Class Form1Tests
         Assert.True(form.Label7.Visible)
         Assert.Equal(form.Label5.Text, form.Label7.Text)
 
+        form.Button3.PerformClick()
+        form.Button4.PerformClick()
         form.Button2.PerformClick()
         Assert.Equal(form.Label5.Text, form.Label7.Text)
     End Sub
@@ -99,11 +101,16 @@ Public Class Form1Tests
             Contestar(dadas(dadas.Count - 1))
             form.Button1.PerformClick()
         End While
+        dadas.Add(Incorrecta())
+        Contestar(dadas(dadas.Count - 1))
         form.Button2.PerformClick()
         form.Button3.PerformClick()
 
-        For pregunta As Integer = dadas.Count - 1 To dadas.Count - 2 Step -1
-            form.Button4.PerformClick()
+        ' Back two questions, then forward again to the last one.
+        Dim pregunta As Integer = dadas.Count - 1
+        For Each paso As Integer In {-1, -1, 1, 1}
+            If paso < 0 Then form.Button4.PerformClick() Else form.Button5.PerformClick()
+            pregunta += paso
             Assert.Equal(Preguntas().Rows(pregunta)("Respuesta Correcta"), form.Label10.Text)
             Assert.Equal(dadas(pregunta).ToString(), form.Label11.Text)
         Next
